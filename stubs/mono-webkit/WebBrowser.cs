@@ -55,8 +55,7 @@ namespace Mono.WebKit
         /// </summary>
         public bool OpenNewWindow(string href)
         {
-            if (href != null)
-                document.Active = new Element(href);
+            document.Active = href == null ? document.Body : new Element(href);
             return CreateNewWindow != null && CreateNewWindow(this, new CreateNewWindowEventArgs(false));
         }
 
