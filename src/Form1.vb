@@ -39,38 +39,38 @@ Public Class Form1
         Form2.Show()
     End Sub
 
-    Private Sub WebBrowser1_NewWindow1(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles WebBrowser1.NewWindow
+    Private Sub WebBrowser1_NewWindow(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles WebBrowser1.NewWindow
         ' Cancelling stops the separate window; the link opens in this pane instead.
         e.Cancel = True
         ' Reads the focused element's href, so a new window not opened from a focused link gives
         ' "" and the pane stays put.
-        Dim tmp As String = sender.Document.ActiveElement.GetAttribute("href")
-        If tmp <> "" Then
-            WebBrowser1.Url = New System.Uri(tmp)
+        Dim href As String = sender.Document.ActiveElement.GetAttribute("href")
+        If href <> "" Then
+            WebBrowser1.Url = New System.Uri(href)
         End If
     End Sub
 
-    Private Sub WebBrowser2_NewWindow1(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles WebBrowser2.NewWindow
+    Private Sub WebBrowser2_NewWindow(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles WebBrowser2.NewWindow
         e.Cancel = True
-        Dim tmp As String = sender.Document.ActiveElement.GetAttribute("href")
-        If tmp <> "" Then
-            WebBrowser2.Url = New System.Uri(tmp)
+        Dim href As String = sender.Document.ActiveElement.GetAttribute("href")
+        If href <> "" Then
+            WebBrowser2.Url = New System.Uri(href)
         End If
     End Sub
 
-    Private Sub WebBrowser3_NewWindow1(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles WebBrowser3.NewWindow
+    Private Sub WebBrowser3_NewWindow(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles WebBrowser3.NewWindow
         e.Cancel = True
-        Dim tmp As String = sender.Document.ActiveElement.GetAttribute("href")
-        If tmp <> "" Then
-            WebBrowser3.Url = New System.Uri(tmp)
+        Dim href As String = sender.Document.ActiveElement.GetAttribute("href")
+        If href <> "" Then
+            WebBrowser3.Url = New System.Uri(href)
         End If
     End Sub
 
-    Private Sub WebBrowser4_NewWindow1(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles WebBrowser4.NewWindow
+    Private Sub WebBrowser4_NewWindow(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles WebBrowser4.NewWindow
         e.Cancel = True
-        Dim tmp As String = sender.Document.ActiveElement.GetAttribute("href")
-        If tmp <> "" Then
-            WebBrowser4.Url = New System.Uri(tmp)
+        Dim href As String = sender.Document.ActiveElement.GetAttribute("href")
+        If href <> "" Then
+            WebBrowser4.Url = New System.Uri(href)
         End If
     End Sub
 
